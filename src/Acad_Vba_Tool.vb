@@ -1191,7 +1191,7 @@ Module Acad_Vba_Tool
         Dim fn As String = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location) & "\MK_Autofile.dxf"
         ' Any earlier file is removed first, so the open-retry loop below can only succeed once
         ' dxfout has written a new one.
-        File.Delete(fn)
+        System.IO.File.Delete(fn)
 
         Dim filter = Nothing
 

@@ -28,6 +28,7 @@ Public Class CadTests
                 WithForm1(Body)
             Finally
                 Acad.Kill()
+                Acad.WaitForExit()
             End Try
         End Using
     End Sub

@@ -16,8 +16,10 @@ Module susiki
         Next
         ' A subscript _(…) is a note for the drawing text only.
         Dim i As Integer = Moji.IndexOf("_(")
-        Do While i >= 0 AndAlso Tojiru(Moji, i + 1) > 0
-            Moji = Moji.Remove(i, Tojiru(Moji, i + 1) - i + 1)
+        Do While i >= 0
+            Dim Owari As Integer = Tojiru(Moji, i + 1)
+            If Owari < 0 Then Exit Do
+            Moji = Moji.Remove(i, Owari - i + 1)
             i = Moji.IndexOf("_(")
         Loop
         Ichi = 0
@@ -211,8 +213,9 @@ Module susiki
                 Exit Sub
             End If
             Form1.Combo2.Text = Gyou(0)
+            Dim Namae() As TextBox = Meisho()
             For i As Integer = 0 To 9
-                Meisho()(i).Text = Gyou(i + 1)
+                Namae(i).Text = Gyou(i + 1)
             Next
             Form1.Text13.Text = String.Join(vbCrLf, Gyou, 11, Gyou.Length - 11)
             Form1.Label9.Text = IO.Path.GetFileName(.FileName)

@@ -138,11 +138,16 @@ Module Acad_Vba_Tool
         LWp(0).LinetypeScale = Lscal
         If Close = True Then LWp(0).Closed = True
 
+        ' A group "456" left from an earlier call is appended to, as Add refuses a name in use.
+        Dim TmpSet
+        Try
+            TmpSet = GetAutoVBA.Adoc.Groups.Item("456")
+        Catch ex As Exception
+            TmpSet = GetAutoVBA.Adoc.Groups.Add("456")
+        End Try
+        TmpSet.AppendItems(LWp)
+
         If Kaiho = 0 Then LWp = Nothing
-
-        Dim TmpSet = GetAutoVBA.Adoc.Groups.Add("456")
-        TmpSet.AppendItems(LWp(0))
-
         LwPlinePlot_Group = LWp
     End Function
     '-----------------------------------------------------------
@@ -483,12 +488,12 @@ Module Acad_Vba_Tool
             TableStyleName = ""
         End If
 
-        ' ActiveSpace 1 is model space. There only the first row height and column width are
-        ' passed, and every row and column is sized in the loop below.
+        ' ActiveSpace 1 is model space. In either space only the first row height and column width
+        ' are passed, and every row and column is sized in the loop below.
         If GetAutoVBA.Adoc.ActiveSpace = 1 Then
             Tbl = GetAutoVBA.Adoc.ModelSpace.AddTable(BaseP, RowCnt, ColCnt, RowH(0), ColW(0))
         Else
-            Tbl = GetAutoVBA.Adoc.PaperSpace.AddTable(BaseP, RowCnt, ColCnt, RowH, ColW)
+            Tbl = GetAutoVBA.Adoc.PaperSpace.AddTable(BaseP, RowCnt, ColCnt, RowH(0), ColW(0))
         End If
 
         If TableStyleName <> "" Then Tbl.StyleName = TableStyleName
@@ -573,9 +578,10 @@ Module Acad_Vba_Tool
         ' UBound of an empty array is -1, so no handle is added.
         For I = 0 To UBound(AddObj)
 
-            wCommand &= "(handent """ & AddObj(I).Handle & """))" & " "
+            wCommand &= "(handent """ & AddObj(I).Handle & """)" & " "
         Next
-        wCommand &= " "
+        ' The empty answer ends the object selection, and the last parenthesis closes (command.
+        wCommand &= """"") "
         GetAutoVBA.Adoc.SendCommand(wCommand)
         ' SendCommand returns before the command runs, and the pause gives the host time to
         ' finish.
@@ -1149,7 +1155,7 @@ Module Acad_Vba_Tool
         LastSeleSet.Select(4)
         ' Only a 3D polyline with a new handle is accepted. Otherwise Poly3DErr is set and Nothing
         ' is returned before any property is touched.
-        If LastSeleSet.item(0).ObjectName = "AcDb3dPolyline" AndAlso LastSeleSet.item(0).Handle <> First Then
+        If LastSeleSet.count > 0 AndAlso LastSeleSet.item(0).ObjectName = "AcDb3dPolyline" AndAlso LastSeleSet.item(0).Handle <> First Then
             Poly3D = LastSeleSet.Item(0)
             ' Pt3D is a flat x, y, z list. The first triple went with the command, so appending
             ' starts at index 3. Nine values give a start point plus two appended vertices.
@@ -1253,7 +1259,7 @@ Module Acad_Vba_Tool
                                 fn & vbCr & _
                                 "v" & vbCr & _
                                 Ver & vbCr & _
-                                "o" & vbCr & "p" & vbCr & _
+                                "o" & vbCr & "(handent """ & TmpObj.Handle & """)" & vbCr & _
                                 vbCr & CStr(fig) & vbCr
                         send_Com_VBA(Cmd)
                         Thread.Sleep(Ti)
@@ -1414,10 +1420,12 @@ A:
 
 
             If SeleSet IsNot Nothing Then
-                ' An empty pick deletes the set and reports False, which DXFout_S_VBA turns into
-                ' the "nothing selected" message.
+                ' An empty pick deletes the set, clears SeleSet so the caller does not delete it
+                ' again, and reports False, which DXFout_S_VBA turns into the "nothing selected"
+                ' message.
                 If SeleSet.count = 0 Then
                     SeleSet.Delete()
+                    SeleSet = Nothing
                     Return False
                 End If
             End If
@@ -1501,7 +1509,7 @@ A:
         Clipboard.Clear()
         Dim I As Integer
         Dim JFLG As Integer
-        Dim SCmd As String = "COPYHIST"
+        Dim SCmd As String = "COPYHIST "
         send_Com_VBA(SCmd)
         For I = 0 To 2
             JFLG = 0

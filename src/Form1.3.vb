@@ -207,9 +207,9 @@ Partial Friend Class Form1
         End With
         Opt_Plus.Checked = True
 
-        For Index = 0 To Text14.Length - 1
-            AddHandler Text14(Index).KeyPress, AddressOf Text14_KeyPress
-            AddHandler Text14(Index).KeyDown, AddressOf Text14_KeyDown
+        ' The name boxes take ↑/↓ only; Text23_KeyPress would let no name but digits in.
+        For Index = 0 To Text23.Length - 1
+            AddHandler Text23(Index).KeyDown, AddressOf Text23_KeyDown
         Next
     End Sub
 

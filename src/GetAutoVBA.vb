@@ -50,8 +50,9 @@ Module GetAutoVBA
                     AppName = "Gcad.Application"
                     ' The edition is read from the third space-separated word of the window title;
                     ' an edition word starting with "LT" is cut to "LT" so the check in GetAcad
-                    ' rejects it.
-                    strings = Split(p.MainWindowTitle, " ")
+                    ' rejects it. Two spaces added to the title make a title of fewer than three
+                    ' words, such as the empty one during startup, give an empty edition word.
+                    strings = Split(p.MainWindowTitle & "  ", " ")
                     If strings(2).Length <= 3 Then
                         GRADE = Left(strings(2), 3)
                     Else
@@ -66,8 +67,9 @@ Module GetAutoVBA
                     ProcName = "bricscad"
                     AppName = "BricscadApp.AcadApplication"
                     ' The edition is the second title word; words starting with "Lite" or "Pro"
-                    ' are cut to exactly "Lite" or "Pro".
-                    strings = Split(p.MainWindowTitle, " ")
+                    ' are cut to exactly "Lite" or "Pro". A title of one word or none gives an empty
+                    ' edition word through the added space.
+                    strings = Split(p.MainWindowTitle & " ", " ")
                     If strings(1).Length <= 4 Then
                         GRADE = Left(strings(1), 4)
                     Else

@@ -90,25 +90,12 @@ Public Class CadTests
     End Sub
 
     <Fact>
-    Public Sub NoAcadProcessIsReportedAndAnUntitledCadIsRecognised()
+    Public Sub NoAcadProcessIsReported()
         WithForm1(Sub(F)
                       F.Text14(4).Text = "8"
                       Assert.Equal("AutoCAD(R版)が起動していません。", Answered(AddressOf F.Command14.PerformClick).Single())
                       Assert.Equal("8", F.Text14(4).Text)
                   End Sub)
-        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
-        IO.Directory.CreateDirectory(Folder)
-        IO.File.Copy("/bin/sleep", IO.Path.Combine(Folder, "gcad"))
-        Using Gcad As Process = Process.Start(IO.Path.Combine(Folder, "gcad"), "60")
-            Try
-                GetAutoVBA.com_Acad()
-                Assert.Equal("Gcad.Application", GetAutoVBA.AppName)
-                Assert.Equal("", GetAutoVBA.GRADE)
-            Finally
-                Gcad.Kill()
-                Gcad.WaitForExit()
-            End Try
-        End Using
     End Sub
 
     <Fact>

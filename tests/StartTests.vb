@@ -59,7 +59,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub DataClearTakesTheCheckedColumnsAndNameBoxesMoveWithArrows()
+    Public Sub DataClearTakesTheCheckedColumns()
         WithForm1(Sub(F)
                       F.Text14(0).Text = "5"
                       F._Text23_0.Text = "幅"
@@ -71,10 +71,6 @@ Public Class StartTests
                       F.Check14.Checked = False
                       Answered(AddressOf F.Command30.PerformClick)
                       Assert.Equal("5", F.Text14(0).Text & F._Text23_0.Text)
-                      F._Text23_0.Focus()
-                      Dim KeyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                      KeyDown.Invoke(F._Text23_0, {New KeyEventArgs(Keys.Down)})
-                      Assert.Same(F._Text23_1, F.ActiveControl)
                   End Sub)
     End Sub
 

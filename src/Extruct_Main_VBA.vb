@@ -88,15 +88,15 @@ Module Extruct_Main_VBA
         Dim Siki As String = ""
         For Each DimObj As Object In SeleSet
             Dim Atai As Double = DimObj.Measurement
-            If Form1.Chk_Dim_Mea.CheckState = 0 AndAlso IsNumeric(DimObj.TextOverride) Then Atai = CDbl(DimObj.TextOverride)
+            If Form1.Chk_Dim_Mea.CheckState = CheckState.Unchecked AndAlso IsNumeric(DimObj.TextOverride) Then Atai = CDbl(DimObj.TextOverride)
             If Siki <> "" Then Siki &= Enzan
             Siki &= CStr(Math.Round(Atai, CInt(Val(Form1.Cbo_Ext_seido.Text)), MidpointRounding.AwayFromZero))
         Next
         SeleSet.Delete()
-        If Form1.Check4.CheckState = 1 Then
+        If Form1.Check4.CheckState = CheckState.Checked Then
             Form1.Text13.SelectedText = Siki
             Form1.Text13.Focus()
-        ElseIf Form1.Check5.CheckState = 1 Then
+        ElseIf Form1.Check5.CheckState = CheckState.Checked Then
             Form1.Text1.SelectedText = Siki
             Form1.Text1.Focus()
         End If
@@ -107,7 +107,7 @@ Module Extruct_Main_VBA
     ''' </summary>
     Public Sub 丸め()
         Dim Keta As String = Marume2(Val(Form1.Combo7.Text))
-        If Form1.Check11.CheckState = 1 Then Keta = "#,##" & Keta
+        If Form1.Check11.CheckState = CheckState.Checked Then Keta = "#,##" & Keta
         For Each Box As TextBox In Form1.Text14
             If IsNumeric(Box.Text) Then Box.Text = Format(CDbl(Box.Text), Keta)
         Next

@@ -176,8 +176,8 @@ Partial Friend Class Form1
         End If
     End Sub
     Private Sub Command28_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command28.Click
-        ' Chr(13) puts the confirmation question on its own line.
-        If (MsgBox("「基本式・計算式・答え・単位」をクリアします。" & Chr(13) & "よろしいですか？", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel) Then Exit Sub
+        ' vbCr puts the confirmation question on its own line.
+        If (MsgBox("「基本式・計算式・答え・単位」をクリアします。" & vbCr & "よろしいですか？", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel) Then Exit Sub
         Text1.Text = ""
         Text2.Text = ""
         Text3.Text = ""

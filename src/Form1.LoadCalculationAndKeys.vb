@@ -3,12 +3,12 @@ Partial Friend Class Form1
 
     Private Sub Command30_Click(eventSender As Object, eventArgs As EventArgs) Handles Command30.Click
         'クリア機能 By 2020.09.03
-        If Check13.CheckState = 0 And Check14.CheckState = 0 Then
+        If Check13.CheckState = CheckState.Unchecked And Check14.CheckState = CheckState.Unchecked Then
             MsgBox("クリアする範囲を選択して下さい。")
             Exit Sub
         End If
         '入力データのクリア
-        If Check13.CheckState = 0 And Check14.CheckState = 1 Then
+        If Check13.CheckState = CheckState.Unchecked And Check14.CheckState = CheckState.Checked Then
             ' Cancel leaves every box untouched, because nothing is cleared before the answer is
             ' known.
             If MsgBox("すべての入力データをクリアします。よろしいですか？", vbCritical + vbQuestion + vbOKCancel) = vbCancel Then Exit Sub
@@ -24,7 +24,7 @@ Partial Friend Class Form1
             Text14(9).Text = ""
         End If
         '名称のクリア
-        If Check13.CheckState = 1 And Check14.CheckState = 0 Then
+        If Check13.CheckState = CheckState.Checked And Check14.CheckState = CheckState.Unchecked Then
             If MsgBox("すべての名称をクリアします。よろしいですか？", vbCritical + vbQuestion + vbOKCancel) = vbCancel Then Exit Sub
             Text23(0).Text = ""
             Text23(1).Text = ""
@@ -38,7 +38,7 @@ Partial Friend Class Form1
             Text23(9).Text = ""
         End If
         '入力データと名称の両クリア
-        If Check13.CheckState = 1 And Check14.CheckState = 1 Then
+        If Check13.CheckState = CheckState.Checked And Check14.CheckState = CheckState.Checked Then
             ' Both names and data are cleared only after a single confirmation.
             If MsgBox("すべての「名称」と「入力データ」をクリアします。" & vbCr & "よろしいですか？", vbCritical + vbQuestion + vbOKCancel) = vbCancel Then Exit Sub
             Text14(0).Text = ""
@@ -71,7 +71,7 @@ Partial Friend Class Form1
         Dim Temp As Object
         ' Check4 and Check5 record which box receives inserted text: Check4 means Text13, Check5
         ' means Text1. The Enter and Option handlers always set one and clear the other.
-        If Check4.CheckState = 1 Then 'フォーカスあり（真なら１）なし（偽 0）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（真なら１）なし（偽 0）
             Temp = Text13.SelectionStart
             ' The caret is held at 0 so the position never goes negative.
             If Temp = 0 Then
@@ -80,7 +80,7 @@ Partial Friend Class Form1
                 Text13.SelectionStart = Temp - 1
             End If
             Text13.Focus()
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             Temp = Text1.SelectionStart
             If Temp = 0 Then
                 Text1.SelectionStart = Temp
@@ -92,7 +92,7 @@ Partial Friend Class Form1
     End Sub
     Private Sub Command39_Click(eventSender As Object, eventArgs As EventArgs) Handles Command39.Click
         Dim Temp As Object
-        If Check4.CheckState = 1 Then 'フォーカスあり（真なら１）なし（偽 0）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（真なら１）なし（偽 0）
             Temp = Text13.SelectionStart
             ' With empty text the caret stays where it is. Otherwise it moves one character right.
             If Len(Text13.Text) = 0 Then
@@ -101,7 +101,7 @@ Partial Friend Class Form1
                 Text13.SelectionStart = Temp + 1
             End If
             Text13.Focus()
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             Temp = Text1.SelectionStart
             If Len(Text1.Text) = 0 Then
                 Text1.SelectionStart = Temp
@@ -258,13 +258,13 @@ Partial Friend Class Form1
                     Text2.Text = 作図文字(Text1.Text)     '作図文字
                     Text1.Focus()
                 End If
-                If IsNumeric(Combo7.Text) And Check11.CheckState = 1 Then
+                If IsNumeric(Combo7.Text) And Check11.CheckState = CheckState.Checked Then
                     wrk = CDbl(Text3.Text)
                     Dim biTmp As Object
                     Dim j As Integer
                     Dim keta_org As String = ""
                     Dim keta2 As String
-                    If Check11.CheckState = 1 Then
+                    If Check11.CheckState = CheckState.Checked Then
                         If Val(Combo7.Text) Then
                             keta_org = ""               '表示小数点以下の桁数指定であれば
                             ' Combo7 gives the number of decimal places to show. For example, "3"
@@ -315,16 +315,16 @@ Partial Friend Class Form1
         ' Only the newly checked option acts, so unchecking the other option does not flip the
         ' flags back.
         If eventSender.Checked Then
-            Check5.CheckState = 1
-            Check4.CheckState = 0
+            Check5.CheckState = CheckState.Checked
+            Check4.CheckState = CheckState.Unchecked
             Text1.Focus()
         End If
     End Sub
 
     Private Sub Option19_CheckedChanged(eventSender As Object, eventArgs As EventArgs) Handles Option19.CheckedChanged
         If eventSender.Checked Then
-            Check4.CheckState = 1
-            Check5.CheckState = 0
+            Check4.CheckState = CheckState.Checked
+            Check5.CheckState = CheckState.Unchecked
             Text13.Focus()
         End If
 
@@ -335,14 +335,14 @@ Partial Friend Class Form1
     ''' focuses Text13.
     ''' </summary>
     Private Sub Text13_Enter(eventSender As Object, eventArgs As EventArgs) Handles Text13.Enter
-        Check4.CheckState = 1
-        Check5.CheckState = 0
+        Check4.CheckState = CheckState.Checked
+        Check5.CheckState = CheckState.Unchecked
         Option19.Checked = True
     End Sub
 
     Private Sub Text1_Enter(eventSender As Object, eventArgs As EventArgs) Handles Text1.Enter
-        Check5.CheckState = 1
-        Check4.CheckState = 0
+        Check5.CheckState = CheckState.Checked
+        Check4.CheckState = CheckState.Unchecked
         Option18.Checked = True
     End Sub
 
@@ -430,11 +430,11 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Command5_Click(eventSender As Object, eventArgs As EventArgs) Handles Command5.Click
-        If Check4.CheckState = 1 Then 'フォーカスあり（真なら１）なし（偽 0）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（真なら１）なし（偽 0）
             ' This inserts the full-width plus sign, not the ASCII "+".
             Text13.SelectedText = "＋"
             Text13.Focus()
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             Text1.SelectedText = "＋"
             Text1.Focus()
         End If
@@ -442,12 +442,12 @@ Partial Friend Class Form1
 
     Private Sub Command1_Click(eventSender As Object, eventArgs As EventArgs) Handles Command1.Click
         Dim Temp As Object
-        If Check4.CheckState = 1 Then 'フォーカスあり（TRUE）なし（偽false）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             If Option2.Checked Then
                 ' The inserted text is 8 characters. Moving back 4 puts the caret between "(" and
                 ' "°", so degrees are typed first, then minutes before ' and seconds before the
                 ' quote mark.
-                Text13.SelectedText = "sin(°'" & Chr(34) & ")"
+                Text13.SelectedText = "sin(°'"")"
                 Temp = Text13.SelectionStart
                 Text13.SelectionStart = Temp - 4
             Else
@@ -460,9 +460,9 @@ Partial Friend Class Form1
                 End If
             End If
             Text13.Focus()
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             If Option2.Checked Then
-                Text1.SelectedText = "sin(°'" & Chr(34) & ")"
+                Text1.SelectedText = "sin(°'"")"
                 Temp = Text1.SelectionStart
                 Text1.SelectionStart = Temp - 4
             Else
@@ -482,10 +482,10 @@ Partial Friend Class Form1
 
 
     Private Sub クリア_Click(sender As Object, e As EventArgs) Handles クリア.Click
-        If Check4.CheckState = 1 Then 'フォーカスあり（TRUE）なし（偽false）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             Text13.SelectedText = "/"
             Text13.Focus()
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             Text1.SelectedText = "/"
             Text1.Focus()
         End If
@@ -493,9 +493,9 @@ Partial Friend Class Form1
 
     Private Sub コサイン_Click(sender As Object, e As EventArgs) Handles コサイン.Click
         Dim Temp As Object
-        If Check4.CheckState = 1 Then 'フォーカスあり（TRUE）なし（偽false）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             If Option2.Checked Then
-                Text13.SelectedText = "cos(°'" & Chr(34) & ")"
+                Text13.SelectedText = "cos(°'"")"
                 Temp = Text13.SelectionStart
                 Text13.SelectionStart = Temp - 4
             Else
@@ -506,9 +506,9 @@ Partial Friend Class Form1
                 End If
             End If
             Text13.Focus()
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             If Option2.Checked Then
-                Text1.SelectedText = "cos(°'" & Chr(34) & ")"
+                Text1.SelectedText = "cos(°'"")"
                 Temp = Text1.SelectionStart
                 Text1.SelectionStart = Temp - 4
             Else
@@ -525,9 +525,9 @@ Partial Friend Class Form1
 
     Private Sub Command7_Click(eventSender As Object, eventArgs As EventArgs) Handles Command7.Click
         Dim Temp As Object
-        If Check4.CheckState = 1 Then 'フォーカスあり（TRUE）なし（偽false）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             If Option2.Checked Then
-                Text13.SelectedText = "tan(°'" & Chr(34) & ")"
+                Text13.SelectedText = "tan(°'"")"
                 Temp = Text13.SelectionStart
                 Text13.SelectionStart = Temp - 4
             Else
@@ -538,9 +538,9 @@ Partial Friend Class Form1
                 End If
             End If
             Text13.Focus()
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             If Option2.Checked Then
-                Text1.SelectedText = "tan(°'" & Chr(34) & ")"
+                Text1.SelectedText = "tan(°'"")"
                 Temp = Text1.SelectionStart
                 Text1.SelectionStart = Temp - 4
             Else
@@ -556,14 +556,14 @@ Partial Friend Class Form1
 
     Private Sub Command8_Click(eventSender As Object, eventArgs As EventArgs) Handles Command8.Click
         Dim Temp As Object
-        If Check4.CheckState = 1 Then 'フォーカスあり（TRUE）なし（偽false）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             ' Moving back 1 puts the caret inside the empty trailing parentheses, ready for the
             ' argument.
             Text13.SelectedText = "sin^(-1)()"
             Text13.Focus()
             Temp = Text13.SelectionStart
             Text13.SelectionStart = Temp - 1
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             Text1.SelectedText = "sin^(-1)()"
             Text1.Focus()
             Temp = Text1.SelectionStart
@@ -573,12 +573,12 @@ Partial Friend Class Form1
 
     Private Sub Command9_Click(eventSender As Object, eventArgs As EventArgs) Handles Command9.Click
         Dim Temp As Object
-        If Check4.CheckState = 1 Then 'フォーカスあり（TRUE）なし（偽false）
+        If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             Text13.SelectedText = "cos^(-1)()"
             Text13.Focus()
             Temp = Text13.SelectionStart
             Text13.SelectionStart = Temp - 1
-        ElseIf Check5.CheckState = 1 Then
+        ElseIf Check5.CheckState = CheckState.Checked Then
             Text1.SelectedText = "cos^(-1)()"
             Text1.Focus()
             Temp = Text1.SelectionStart

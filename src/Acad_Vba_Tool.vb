@@ -377,13 +377,12 @@ Module Acad_Vba_Tool
     Function TextPlot_MoveMatrix(TPt, Text, height, rot, Lay, Linecolor, Alg, Optional Ascal = 1, Optional Kaiho = 0)
         ' Works like TextPlot, but rot is in degrees (90 becomes π/2) and no text style is
         ' applied.
-        Dim PI = 3.141592653589793#
         Dim Txt
         Dim stf
         Dim height1 As Double
         height1 = height / Ascal
         Txt = GetAutoVBA.Adoc.ModelSpace.AddText(Text, TPt, height1)
-        Txt.Rotation = (rot * PI) / 180 'XY平面=0なので方向修正無し
+        Txt.Rotation = (rot * Math.PI) / 180 'XY平面=0なので方向修正無し
         If Lay <> "" Then Txt.Layer = Lay
         If Linecolor <> 0 Then Txt.Color = Linecolor
         stf = Txt.Alignment
@@ -766,7 +765,6 @@ Module Acad_Vba_Tool
         Dim wdy As Double
         Dim wdz As Double
         Dim hs As Double
-        Dim Pi = 3.141592653589793#
         Dim P1(2) As Double  '始点
         Dim P2(2) As Double  '終点
         Dim TextX As Double
@@ -812,14 +810,14 @@ Module Acad_Vba_Tool
         ' points at 3π/4, and the folded angle is 2π - π/4 = 7π/4. Coinciding points give 0.
         If (wdx = 0) And (wdy = 0) Then TAng = 0
         If (wdx > 0) And (wdy = 0) Then TAng = 0
-        If (wdx = 0) And (wdy > 0) Then TAng = Pi / 2
+        If (wdx = 0) And (wdy > 0) Then TAng = Math.PI / 2
         If (wdx < 0) And (wdy = 0) Then TAng = 0
-        If (wdx = 0) And (wdy < 0) Then TAng = Pi / 2
+        If (wdx = 0) And (wdy < 0) Then TAng = Math.PI / 2
 
         If (wdx > 0) And (wdy > 0) Then TAng = Math.Atan(Math.Abs(wdy) / Math.Abs(wdx))
-        If (wdx < 0) And (wdy > 0) Then TAng = Pi / 2 - Math.Atan(Math.Abs(wdy) / Math.Abs(wdx)) + Pi / 2 + Pi
+        If (wdx < 0) And (wdy > 0) Then TAng = Math.PI / 2 - Math.Atan(Math.Abs(wdy) / Math.Abs(wdx)) + Math.PI / 2 + Math.PI
         If (wdx < 0) And (wdy < 0) Then TAng = Math.Atan(Math.Abs(wdy) / Math.Abs(wdx))
-        If (wdx > 0) And (wdy < 0) Then TAng = Pi / 2 - Math.Atan(Math.Abs(wdy) / Math.Abs(wdx)) + Pi * 3 / 2
+        If (wdx > 0) And (wdy < 0) Then TAng = Math.PI / 2 - Math.Atan(Math.Abs(wdy) / Math.Abs(wdx)) + Math.PI * 3 / 2
 
         ' The offset (XOff, hs) is rotated by TAng. With XOff 0, hs 3 and TAng π/2, the text point
         ' moves by (-3, 0).
@@ -843,19 +841,18 @@ Module Acad_Vba_Tool
         ' counter-clockwise from +X. Coinciding points give 0. For example, (0,0) to (-1,-1) gives
         ' π/4 + π = 5π/4.
         Dim wx As Double, wy As Double
-        Dim Pi = 3.141592653589793#
         wx = X1 - x0
         wy = Y1 - y0
         If (wx = 0) And (wy = 0) Then Return (0)
         If (wx > 0) And (wy = 0) Then Return (0)
-        If (wx = 0) And (wy > 0) Then Return (Pi / 2)
-        If (wx < 0) And (wy = 0) Then Return (Pi)
-        If (wx = 0) And (wy < 0) Then Return (Pi * 3 / 2)
+        If (wx = 0) And (wy > 0) Then Return (Math.PI / 2)
+        If (wx < 0) And (wy = 0) Then Return (Math.PI)
+        If (wx = 0) And (wy < 0) Then Return (Math.PI * 3 / 2)
 
         If (wx > 0) And (wy > 0) Then Return (Math.Atan(Math.Abs(wy) / Math.Abs(wx)))
-        If (wx < 0) And (wy > 0) Then Return (Pi / 2 - Math.Atan(Math.Abs(wy) / Math.Abs(wx)) + Pi / 2)
-        If (wx < 0) And (wy < 0) Then Return (Math.Atan(Math.Abs(wy) / Math.Abs(wx)) + Pi)
-        If (wx > 0) And (wy < 0) Then Return (Pi / 2 - Math.Atan(Math.Abs(wy) / Math.Abs(wx)) + Pi * 3 / 2)
+        If (wx < 0) And (wy > 0) Then Return (Math.PI / 2 - Math.Atan(Math.Abs(wy) / Math.Abs(wx)) + Math.PI / 2)
+        If (wx < 0) And (wy < 0) Then Return (Math.Atan(Math.Abs(wy) / Math.Abs(wx)) + Math.PI)
+        If (wx > 0) And (wy < 0) Then Return (Math.PI / 2 - Math.Atan(Math.Abs(wy) / Math.Abs(wx)) + Math.PI * 3 / 2)
         ' Reached only when an input is NaN, because every sign combination of finite wx and wy
         ' returns above.
         Return (Double.NaN)

@@ -139,13 +139,13 @@ Module Acad_Vba_Tool
         If Close = True Then LWp(0).Closed = True
 
         ' A group "456" left from an earlier call is appended to, as Add refuses a name in use.
-        Dim TmpSet
+        Dim Grp
         Try
-            TmpSet = GetAutoVBA.Adoc.Groups.Item("456")
+            Grp = GetAutoVBA.Adoc.Groups.Item("456")
         Catch ex As Exception
-            TmpSet = GetAutoVBA.Adoc.Groups.Add("456")
+            Grp = GetAutoVBA.Adoc.Groups.Add("456")
         End Try
-        TmpSet.AppendItems(LWp)
+        Grp.AppendItems(LWp)
 
         If Kaiho = 0 Then LWp = Nothing
         LwPlinePlot_Group = LWp
@@ -647,7 +647,7 @@ Module Acad_Vba_Tool
         Dim ucsorg() As Double
         ucsorg = GetAutoVBA.Adoc.GetVariable("UCSORG")
 
-        Dim vec() As Double, MOrg() As Double
+        Dim XAxis() As Double, YAxis() As Double
         Dim XDir(2) As Double
         Dim YDir(2) As Double
         Dim ZDir(2) As Double
@@ -656,16 +656,16 @@ Module Acad_Vba_Tool
         ZDir(0) = 0 : ZDir(1) = 0 : ZDir(2) = 1
         ' The True flag translates the axes as displacements, so the UCS origin stays out of the
         ' rotation part.
-        vec = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 0, 1, True)
-        MOrg = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 0, 1, True)
+        XAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 0, 1, True)
+        YAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 0, 1, True)
 
-        Dim vec2() As Double
-        vec2 = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 0, 1, True)
+        Dim ZAxis() As Double
+        ZAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 0, 1, True)
 
         Dim mat(3, 3) As Double
-        mat(0, 0) = vec(0) : mat(0, 1) = vec(1) : mat(0, 2) = vec(2) : mat(0, 3) = ucsorg(0)
-        mat(1, 0) = MOrg(0) : mat(1, 1) = MOrg(1) : mat(1, 2) = MOrg(2) : mat(1, 3) = ucsorg(1)
-        mat(2, 0) = vec2(0) : mat(2, 1) = vec2(1) : mat(2, 2) = vec2(2) : mat(2, 3) = ucsorg(2)
+        mat(0, 0) = XAxis(0) : mat(0, 1) = XAxis(1) : mat(0, 2) = XAxis(2) : mat(0, 3) = ucsorg(0)
+        mat(1, 0) = YAxis(0) : mat(1, 1) = YAxis(1) : mat(1, 2) = YAxis(2) : mat(1, 3) = ucsorg(1)
+        mat(2, 0) = ZAxis(0) : mat(2, 1) = ZAxis(1) : mat(2, 2) = ZAxis(2) : mat(2, 3) = ucsorg(2)
         mat(3, 0) = 0 : mat(3, 1) = 0 : mat(3, 2) = 0 : mat(3, 3) = 1
         MyGetUcsMatrix = mat
 
@@ -677,23 +677,23 @@ Module Acad_Vba_Tool
         Dim ucsorg() As Double
         ucsorg = GetAutoVBA.Adoc.GetVariable("UCSORG")
 
-        Dim vec() As Double, MOrg() As Double
+        Dim XAxis() As Double, YAxis() As Double
         Dim XDir(2) As Double
         Dim YDir(2) As Double
         Dim ZDir(2) As Double
         XDir(0) = 1 : XDir(1) = 0 : XDir(2) = 0
         YDir(0) = 0 : YDir(1) = 1 : YDir(2) = 0
         ZDir(0) = 0 : ZDir(1) = 0 : ZDir(2) = 1
-        vec = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 1, 0, True)
-        MOrg = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 1, 0, True)
+        XAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 1, 0, True)
+        YAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 1, 0, True)
 
-        Dim vec2() As Double
-        vec2 = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 1, 0, True)
+        Dim ZAxis() As Double
+        ZAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 1, 0, True)
 
         Dim mat(3, 3) As Double
-        mat(0, 0) = vec(0) : mat(0, 1) = vec(1) : mat(0, 2) = vec(2) : mat(0, 3) = -ucsorg(0)
-        mat(1, 0) = MOrg(0) : mat(1, 1) = MOrg(1) : mat(1, 2) = MOrg(2) : mat(1, 3) = -ucsorg(1)
-        mat(2, 0) = vec2(0) : mat(2, 1) = vec2(1) : mat(2, 2) = vec2(2) : mat(2, 3) = -ucsorg(2)
+        mat(0, 0) = XAxis(0) : mat(0, 1) = XAxis(1) : mat(0, 2) = XAxis(2) : mat(0, 3) = -ucsorg(0)
+        mat(1, 0) = YAxis(0) : mat(1, 1) = YAxis(1) : mat(1, 2) = YAxis(2) : mat(1, 3) = -ucsorg(1)
+        mat(2, 0) = ZAxis(0) : mat(2, 1) = ZAxis(1) : mat(2, 2) = ZAxis(2) : mat(2, 3) = -ucsorg(2)
         mat(3, 0) = 0 : mat(3, 1) = 0 : mat(3, 2) = 0 : mat(3, 3) = 1
         MyGetInvUcsMatrix = mat
 
@@ -714,21 +714,21 @@ Module Acad_Vba_Tool
     Function MyGetOcsMatrix(Normal) As Object
         ' Rotation only, with column 3 at 0. It is the identity when Normal is WCS Z (0,0,1).
         Dim matX(3, 3) As Double
-        Dim vec() As Double, MOrg() As Double
+        Dim XAxis() As Double, YAxis() As Double
         Dim XDir(2) As Double
         Dim YDir(2) As Double
         Dim ZDir(2) As Double
         XDir(0) = 1 : XDir(1) = 0 : XDir(2) = 0
         YDir(0) = 0 : YDir(1) = 1 : YDir(2) = 0
         ZDir(0) = 0 : ZDir(1) = 0 : ZDir(2) = 1
-        vec = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 0, 4, True, Normal)
-        MOrg = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 0, 4, True, Normal)
-        Dim vec2() As Double
-        vec2 = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 0, 4, True, Normal)
+        XAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 0, 4, True, Normal)
+        YAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 0, 4, True, Normal)
+        Dim ZAxis() As Double
+        ZAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 0, 4, True, Normal)
 
-        matX(0, 0) = vec(0) : matX(0, 1) = vec(1) : matX(0, 2) = vec(2) : matX(0, 3) = 0
-        matX(1, 0) = MOrg(0) : matX(1, 1) = MOrg(1) : matX(1, 2) = MOrg(2) : matX(1, 3) = 0
-        matX(2, 0) = vec2(0) : matX(2, 1) = vec2(1) : matX(2, 2) = vec2(2) : matX(2, 3) = 0
+        matX(0, 0) = XAxis(0) : matX(0, 1) = XAxis(1) : matX(0, 2) = XAxis(2) : matX(0, 3) = 0
+        matX(1, 0) = YAxis(0) : matX(1, 1) = YAxis(1) : matX(1, 2) = YAxis(2) : matX(1, 3) = 0
+        matX(2, 0) = ZAxis(0) : matX(2, 1) = ZAxis(1) : matX(2, 2) = ZAxis(2) : matX(2, 3) = 0
         matX(3, 0) = 0 : matX(3, 1) = 0 : matX(3, 2) = 0 : matX(3, 3) = 1
 
 
@@ -738,21 +738,21 @@ Module Acad_Vba_Tool
     Function MyGetInvOcsMatrix(Normal) As Object
         ' The inverse rotation of MyGetOcsMatrix, built from the OCS axes expressed in WCS.
         Dim matX(3, 3) As Double
-        Dim vec() As Double, MOrg() As Double
+        Dim XAxis() As Double, YAxis() As Double
         Dim XDir(2) As Double
         Dim YDir(2) As Double
         Dim ZDir(2) As Double
         XDir(0) = 1 : XDir(1) = 0 : XDir(2) = 0
         YDir(0) = 0 : YDir(1) = 1 : YDir(2) = 0
         ZDir(0) = 0 : ZDir(1) = 0 : ZDir(2) = 1
-        vec = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 4, 0, True, Normal)
-        MOrg = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 4, 0, True, Normal)
-        Dim vec2() As Double
-        vec2 = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 4, 0, True, Normal)
+        XAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(XDir, 4, 0, True, Normal)
+        YAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(YDir, 4, 0, True, Normal)
+        Dim ZAxis() As Double
+        ZAxis = GetAutoVBA.Adoc.Utility.TranslateCoordinates(ZDir, 4, 0, True, Normal)
 
-        matX(0, 0) = vec(0) : matX(0, 1) = vec(1) : matX(0, 2) = vec(2) : matX(0, 3) = 0
-        matX(1, 0) = MOrg(0) : matX(1, 1) = MOrg(1) : matX(1, 2) = MOrg(2) : matX(1, 3) = 0
-        matX(2, 0) = vec2(0) : matX(2, 1) = vec2(1) : matX(2, 2) = vec2(2) : matX(2, 3) = 0
+        matX(0, 0) = XAxis(0) : matX(0, 1) = XAxis(1) : matX(0, 2) = XAxis(2) : matX(0, 3) = 0
+        matX(1, 0) = YAxis(0) : matX(1, 1) = YAxis(1) : matX(1, 2) = YAxis(2) : matX(1, 3) = 0
+        matX(2, 0) = ZAxis(0) : matX(2, 1) = ZAxis(1) : matX(2, 2) = ZAxis(2) : matX(2, 3) = 0
         matX(3, 0) = 0 : matX(3, 1) = 0 : matX(3, 2) = 0 : matX(3, 3) = 1
 
 
@@ -797,7 +797,6 @@ Module Acad_Vba_Tool
                 Wp = ChgUCS(TxtPt)
                 wdx = Wp2(0) - Wp1(0)
                 wdy = Wp2(1) - Wp1(1)
-                Dim Carg As Double = Atn360(0, 0, UcsMatrix(0, 0), UcsMatrix(1, 0))
             Else
                 Wp = TxtPt.Clone
             End If
@@ -1061,7 +1060,7 @@ Module Acad_Vba_Tool
             End Try
             Thread.Sleep(Ti)
 
-            Return (CDbl(Atn360(PtA(0), PtA(1), PtB(0), PtB(1))))
+            Return (Atn360(PtA(0), PtA(1), PtB(0), PtB(1)))
         Catch ex As Exception
             Beep()
             MsgBox("予期せぬエラーが発生しました、「角度の取得」を中断します。" & vbCr & "ご迷惑をおかけして申し訳ございません" _
@@ -1196,7 +1195,7 @@ Module Acad_Vba_Tool
         ' dxfout has written a new one.
         System.IO.File.Delete(fn)
 
-        Dim filter = Nothing
+        Dim SeleSet = Nothing
 
         Try
             Select Case Opt
@@ -1204,7 +1203,7 @@ Module Acad_Vba_Tool
                 ' exports the previous selection, which is the one just made on screen.
                 Case "True"
                     If FilterName <> "" Then
-                        If Select_SelectionSet(filter) = True Then
+                        If Select_SelectionSet(SeleSet) = True Then
                             ' EXPERT 2 and FILEDIA 0 let dxfout take the file name, version,
                             ' object choice and precision from this string instead of dialogs. The
                             ' second command sets them to 0 and 1, not back to whatever they were
@@ -1228,7 +1227,7 @@ Module Acad_Vba_Tool
                             Return (0)
                         End If
                     Else
-                        If Select_SelectionSet(filter) = True Then
+                        If Select_SelectionSet(SeleSet) = True Then
                             Dim Cmd = "expert" & vbCr & "2" & vbCr & "filedia" & vbCr & "0" & vbCr & _
                                    "dxfout" & vbCr & _
                                     fn & vbCr & _
@@ -1341,16 +1340,16 @@ Module Acad_Vba_Tool
 
             ' The named selection set is deleted here on every path, so the next call can add it
             ' again under the same name.
-            If filter IsNot Nothing Then
-                filter.delete()
-                filter = Nothing
+            If SeleSet IsNot Nothing Then
+                SeleSet.delete()
+                SeleSet = Nothing
             End If
         End Try
 
         If GetDXFVBA = 1 Then
             Dim R As StreamReader = Nothing
             Dim TimeW As Integer = 1000
-            Dim Toserance = 15000
+            Dim Tolerance = 15000
             ' Allows up to 121 attempts to open the export file. A successful open is taken as the
             ' sign that dxfout has written it.
             For i As Integer = 0 To 120
@@ -1371,12 +1370,12 @@ A:
                 ' For above and skips this label. Each failure adds 1000 in the Catch and 10000
                 ' here, so the waits run 1 s, 12 s, 23 s and so on.
                 TimeW += 10000
-                ' Toserance starts at 15000 and rises by 15000 after each prompt. With these step
+                ' Tolerance starts at 15000 and rises by 15000 after each prompt. With these step
                 ' sizes the first prompt comes after the second failed open (TimeW 23000 against
                 ' 15000). Answering No stops with GetDXFVBA left at 0.
-                If TimeW > Toserance Then
+                If TimeW > Tolerance Then
                     If MessageBox.Show("図形の取得に予想以上に時間がかかっています。続行しますか?", "予期せぬエラー", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.No Then Exit For
-                    Toserance += 15000
+                    Tolerance += 15000
                 End If
                 If i = 120 Then
                     MessageBox.Show("図形を取得できませんでした。", "予期せぬエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -75,69 +75,69 @@ Partial Friend Class Form1
     ''' </summary>
     Private Sub Command26_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim i As Integer
-        Dim duty As Object
-        Dim index As Short
+        Dim KeyText As String
+        Dim index As Integer
         For i = 0 To Command26.Length - 1
             If Command26(i).Equals(eventSender) Then
-                index = CShort(i)
+                index = i
             End If
         Next
-        ' Indexes with no branch below, such as 10 and 22, leave duty empty.
-        duty = ""
+        ' Indexes with no branch below, such as 10 and 22, leave KeyText empty.
+        KeyText = ""
         If index = 0 Then
-            duty = "0"
+            KeyText = "0"
         ElseIf index = 1 Then
-            duty = "1"
+            KeyText = "1"
         ElseIf index = 2 Then
-            duty = "2"
+            KeyText = "2"
         ElseIf index = 3 Then
-            duty = "3"
+            KeyText = "3"
         ElseIf index = 4 Then
-            duty = "4"
+            KeyText = "4"
         ElseIf index = 5 Then
-            duty = "5"
+            KeyText = "5"
         ElseIf index = 6 Then
-            duty = "6"
+            KeyText = "6"
         ElseIf index = 7 Then
-            duty = "7"
+            KeyText = "7"
         ElseIf index = 8 Then
-            duty = "8"
+            KeyText = "8"
         ElseIf index = 9 Then
-            duty = "9"
+            KeyText = "9"
         ElseIf index = 11 Then
-            duty = "."
+            KeyText = "."
         ElseIf index = 12 Then
             ' The variable letters are full-width characters, not ASCII A to J.
-            duty = "Ａ"
+            KeyText = "Ａ"
         ElseIf index = 13 Then
-            duty = "Ｂ"
+            KeyText = "Ｂ"
         ElseIf index = 14 Then
-            duty = "Ｃ"
+            KeyText = "Ｃ"
         ElseIf index = 15 Then
-            duty = "Ｄ"
+            KeyText = "Ｄ"
         ElseIf index = 16 Then
-            duty = "Ｅ"
+            KeyText = "Ｅ"
         ElseIf index = 17 Then
-            duty = "Ｆ"
+            KeyText = "Ｆ"
         ElseIf index = 18 Then
-            duty = "Ｇ"
+            KeyText = "Ｇ"
         ElseIf index = 19 Then
-            duty = "Ｈ"
+            KeyText = "Ｈ"
         ElseIf index = 20 Then
-            duty = "Ｉ"
+            KeyText = "Ｉ"
         ElseIf index = 21 Then
-            duty = "Ｊ"
+            KeyText = "Ｊ"
         ElseIf index = 23 Then
-            duty = ","
+            KeyText = ","
         End If
         ' Check4 wins when both boxes are checked. With neither checked, the click inserts
         ' nothing. Text replaces any selection at the caret, and focus goes back so typing can
         ' continue in the same box.
         If (Check4.CheckState = System.Windows.Forms.CheckState.Checked) Then
-            Text13.SelectedText = duty
+            Text13.SelectedText = KeyText
             Text13.Focus()
         ElseIf (Check5.CheckState = System.Windows.Forms.CheckState.Checked) Then
-            Text1.SelectedText = duty
+            Text1.SelectedText = KeyText
             Text1.Focus()
         End If
     End Sub

@@ -130,11 +130,11 @@ Partial Friend Class Form1
         End If
 
 
-        Dim damy As Object
-        damy = CreateObject("Scripting.FileSystemObject")
+        Dim Fso As Object
+        Fso = CreateObject("Scripting.FileSystemObject")
         ' CreateTextFile overwrites any existing file, leaving an empty script. Close releases the
         ' handle so the file can be written to elsewhere. FormClosed deletes it.
-        damy.CreateTextFile(My.Application.Info.DirectoryPath & "\数式作図.scr").Close()
+        Fso.CreateTextFile(My.Application.Info.DirectoryPath & "\数式作図.scr").Close()
 
         Me.Text = My.Application.Info.Title & " Ver" & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision
 
@@ -226,7 +226,6 @@ Partial Friend Class Form1
         Dim Kangaku As Double
         Dim Keta As Object
         Keta = Combo1.Text    '丸め桁
-        Dim wrk
         ' AndAlso keeps the numeric comparison from running on non-numeric text. The 12-place
         ' limit matches the first rounding step in this method.
         If IsNumeric(Keta) AndAlso MaxKeta < Keta Then
@@ -259,8 +258,6 @@ Partial Friend Class Form1
                     Text1.Focus()
                 End If
                 If IsNumeric(Combo7.Text) And Check11.CheckState = CheckState.Checked Then
-                    wrk = CDbl(Text3.Text)
-                    Dim biTmp As Object
                     Dim j As Integer
                     Dim keta_org As String = ""
                     Dim keta2 As String
@@ -288,8 +285,7 @@ Partial Friend Class Form1
                     End If
                     ' From here on Text3 and Text4 hold the formatted text, which may include
                     ' thousands separators, not the plain number.
-                    biTmp = Format(wrk, keta2)
-                    Text3.Text = biTmp
+                    Text3.Text = Format(CDbl(Text3.Text), keta2)
                     Text4.Text = Text3.Text
                     Text2.Text = 作図文字(Text1.Text)     '作図文字
                     Text1.Focus()
@@ -300,14 +296,14 @@ Partial Friend Class Form1
 
     Private Sub Form1_FormClosed(eventSender As Object, eventArgs As FormClosedEventArgs) Handles Me.FormClosed
         '全体終了ルーチン 2014.08.28/03
-        Dim damy As Object
+        Dim Fso As Object
         Form2.Close()               'Form2を閉じる
         ACAD_Kaiho(True)            'ACADオブジェクト削除
         '作図支援跡始末
-        damy = CreateObject("Scripting.FileSystemObject")
+        Fso = CreateObject("Scripting.FileSystemObject")
         ' GetFile raises an error when the file is absent, so the delete below then does not run.
-        damy.getFile(My.Application.Info.DirectoryPath & "\数式作図.scr")
-        damy.DeleteFile(My.Application.Info.DirectoryPath & "\数式作図.scr")
+        Fso.getFile(My.Application.Info.DirectoryPath & "\数式作図.scr")
+        Fso.DeleteFile(My.Application.Info.DirectoryPath & "\数式作図.scr")
 
     End Sub
 
@@ -363,8 +359,6 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Text14_KeyDown(eventSender As Object, eventArgs As KeyEventArgs)
-        Dim KeyCode As Integer = eventArgs.KeyCode
-        Dim Shift As Integer = eventArgs.KeyData \ &H10000
         Dim arrNo As Int16
         Dim i As Integer
         For i = 0 To Text14.Length - 1
@@ -373,7 +367,7 @@ Partial Friend Class Form1
         ' Box 9 is mapped to -1. Down from 9 then goes to box 0, and Up from 9 is sent explicitly
         ' to box 8.
         If arrNo = 9 Then arrNo = -1
-        Select Case KeyCode
+        Select Case eventArgs.KeyCode
             Case System.Windows.Forms.Keys.Up
                 ' Up from the first box does nothing.
                 If arrNo = 0 Then
@@ -405,15 +399,13 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Text23_KeyDown(eventSender As Object, eventArgs As KeyEventArgs)
-        Dim KeyCode As Integer = eventArgs.KeyCode
-        Dim Shift As Integer = eventArgs.KeyData \ &H10000
         Dim arrNo As Int16
         Dim i As Integer
         For i = 0 To Text23.Length - 1
             If Text23(i).Equals(eventSender) Then arrNo = i
         Next
         If arrNo = 9 Then arrNo = -1
-        Select Case KeyCode
+        Select Case eventArgs.KeyCode
             Case System.Windows.Forms.Keys.Up
                 If arrNo = 0 Then
                     Exit Sub
@@ -441,35 +433,30 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Command1_Click(eventSender As Object, eventArgs As EventArgs) Handles Command1.Click
-        Dim Temp As Object
         If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             If Option2.Checked Then
                 ' The inserted text is 8 characters. Moving back 4 puts the caret between "(" and
                 ' "°", so degrees are typed first, then minutes before ' and seconds before the
                 ' quote mark.
                 Text13.SelectedText = "sin(°'"")"
-                Temp = Text13.SelectionStart
-                Text13.SelectionStart = Temp - 4
+                Text13.SelectionStart -= 4
             Else
                 If Option1.Checked Then
                     ' The inserted text is 6 characters. Moving back 2 leaves the caret just
                     ' before "°", ready for the degree value.
                     Text13.SelectedText = "sin(°)"
-                    Temp = Text13.SelectionStart
-                    Text13.SelectionStart = Temp - 2
+                    Text13.SelectionStart -= 2
                 End If
             End If
             Text13.Focus()
         ElseIf Check5.CheckState = CheckState.Checked Then
             If Option2.Checked Then
                 Text1.SelectedText = "sin(°'"")"
-                Temp = Text1.SelectionStart
-                Text1.SelectionStart = Temp - 4
+                Text1.SelectionStart -= 4
             Else
                 If Option1.Checked Then
                     Text1.SelectedText = "sin(°)"
-                    Temp = Text1.SelectionStart
-                    Text1.SelectionStart = Temp - 2
+                    Text1.SelectionStart -= 2
                 End If
             End If
             Text1.Focus()
@@ -492,30 +479,25 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub コサイン_Click(sender As Object, e As EventArgs) Handles コサイン.Click
-        Dim Temp As Object
         If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             If Option2.Checked Then
                 Text13.SelectedText = "cos(°'"")"
-                Temp = Text13.SelectionStart
-                Text13.SelectionStart = Temp - 4
+                Text13.SelectionStart -= 4
             Else
                 If Option1.Checked Then
                     Text13.SelectedText = "cos(°)"
-                    Temp = Text13.SelectionStart
-                    Text13.SelectionStart = Temp - 2
+                    Text13.SelectionStart -= 2
                 End If
             End If
             Text13.Focus()
         ElseIf Check5.CheckState = CheckState.Checked Then
             If Option2.Checked Then
                 Text1.SelectedText = "cos(°'"")"
-                Temp = Text1.SelectionStart
-                Text1.SelectionStart = Temp - 4
+                Text1.SelectionStart -= 4
             Else
                 If Option1.Checked Then
                     Text1.SelectedText = "cos(°)"
-                    Temp = Text1.SelectionStart
-                    Text1.SelectionStart = Temp - 2
+                    Text1.SelectionStart -= 2
                 End If
             End If
             Text1.Focus()
@@ -524,30 +506,25 @@ Partial Friend Class Form1
 
 
     Private Sub Command7_Click(eventSender As Object, eventArgs As EventArgs) Handles Command7.Click
-        Dim Temp As Object
         If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             If Option2.Checked Then
                 Text13.SelectedText = "tan(°'"")"
-                Temp = Text13.SelectionStart
-                Text13.SelectionStart = Temp - 4
+                Text13.SelectionStart -= 4
             Else
                 If Option1.Checked Then
                     Text13.SelectedText = "tan(°)"
-                    Temp = Text13.SelectionStart
-                    Text13.SelectionStart = Temp - 2
+                    Text13.SelectionStart -= 2
                 End If
             End If
             Text13.Focus()
         ElseIf Check5.CheckState = CheckState.Checked Then
             If Option2.Checked Then
                 Text1.SelectedText = "tan(°'"")"
-                Temp = Text1.SelectionStart
-                Text1.SelectionStart = Temp - 4
+                Text1.SelectionStart -= 4
             Else
                 If Option1.Checked Then
                     Text1.SelectedText = "tan(°)"
-                    Temp = Text1.SelectionStart
-                    Text1.SelectionStart = Temp - 2
+                    Text1.SelectionStart -= 2
                 End If
             End If
             Text1.Focus()
@@ -555,34 +532,28 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Command8_Click(eventSender As Object, eventArgs As EventArgs) Handles Command8.Click
-        Dim Temp As Object
         If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             ' Moving back 1 puts the caret inside the empty trailing parentheses, ready for the
             ' argument.
             Text13.SelectedText = "sin^(-1)()"
             Text13.Focus()
-            Temp = Text13.SelectionStart
-            Text13.SelectionStart = Temp - 1
+            Text13.SelectionStart -= 1
         ElseIf Check5.CheckState = CheckState.Checked Then
             Text1.SelectedText = "sin^(-1)()"
             Text1.Focus()
-            Temp = Text1.SelectionStart
-            Text1.SelectionStart = Temp - 1
+            Text1.SelectionStart -= 1
         End If
     End Sub
 
     Private Sub Command9_Click(eventSender As Object, eventArgs As EventArgs) Handles Command9.Click
-        Dim Temp As Object
         If Check4.CheckState = CheckState.Checked Then 'フォーカスあり（TRUE）なし（偽false）
             Text13.SelectedText = "cos^(-1)()"
             Text13.Focus()
-            Temp = Text13.SelectionStart
-            Text13.SelectionStart = Temp - 1
+            Text13.SelectionStart -= 1
         ElseIf Check5.CheckState = CheckState.Checked Then
             Text1.SelectedText = "cos^(-1)()"
             Text1.Focus()
-            Temp = Text1.SelectionStart
-            Text1.SelectionStart = Temp - 1
+            Text1.SelectionStart -= 1
         End If
     End Sub
 End Class

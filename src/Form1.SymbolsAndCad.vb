@@ -11,17 +11,15 @@ Partial Friend Class Form1
 			Text13.SelectedText = "tan^(-1)()"
 			Text13.Focus()
 			'＋（）上
-			Dim i = Text13.SelectionStart
 			' SelectedText leaves the caret after the inserted text, so one step back puts it
 			' inside the empty brackets. Inserting "tan^(-1)()" at position 0 leaves the caret at
 			' 10, and moving it to 9 puts it between "(" and ")".
-			Text13.SelectionStart = i - 1
+			Text13.SelectionStart -= 1
 		ElseIf Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Text1.SelectedText = "tan^(-1)()"
 			Text1.Focus()
 			'＋（）上
-			Dim i = Text1.SelectionStart
-			Text1.SelectionStart = i - 1
+			Text1.SelectionStart -= 1
 		End If
 	End Sub
 
@@ -43,14 +41,12 @@ Partial Friend Class Form1
 			Text13.SelectedText = "√()"
 			Text13.Focus()
 			'＋（）上
-			Dim i = Text13.SelectionStart
-			Text13.SelectionStart = i - 1
+			Text13.SelectionStart -= 1
 		ElseIf Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Text1.SelectedText = "√()"
 			Text1.Focus()
 			'＋（）上
-			Dim i = Text1.SelectionStart
-			Text1.SelectionStart = i - 1
+			Text1.SelectionStart -= 1
 		End If
 
 	End Sub
@@ -61,14 +57,12 @@ Partial Friend Class Form1
 			Text13.SelectedText = "_()"
 			Text13.Focus()
 			'＋（）上付き
-			Dim i = Text13.SelectionStart
-			Text13.SelectionStart = i - 1
+			Text13.SelectionStart -= 1
 		ElseIf Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Text1.SelectedText = "_()"
 			Text1.Focus()
 			'＋（）上付き
-			Dim i = Text1.SelectionStart
-			Text1.SelectionStart = i - 1
+			Text1.SelectionStart -= 1
 		End If
 
 	End Sub
@@ -117,14 +111,12 @@ Partial Friend Class Form1
 			Text13.SelectedText = "()"
 			Text13.Focus()
 			'＋（）上付き
-			Dim i = Text13.SelectionStart
-			Text13.SelectionStart = i - 1
+			Text13.SelectionStart -= 1
 		ElseIf Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Text1.SelectedText = "()"
 			Text1.Focus()
 			'＋（）上付き
-			Dim i = Text1.SelectionStart
-			Text1.SelectionStart = i - 1
+			Text1.SelectionStart -= 1
 		End If
 
 	End Sub
@@ -134,14 +126,12 @@ Partial Friend Class Form1
 			Text13.SelectedText = "^()"
 			Text13.Focus()
 			'＋（）上付き
-			Dim i = Text13.SelectionStart
-			Text13.SelectionStart = i - 1
+			Text13.SelectionStart -= 1
 		ElseIf Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Text1.SelectedText = "^()"
 			Text1.Focus()
 			'＋（）上付き
-			Dim i = Text1.SelectionStart
-			Text1.SelectionStart = i - 1
+			Text1.SelectionStart -= 1
 		End If
 
 	End Sub
@@ -151,14 +141,12 @@ Partial Friend Class Form1
 			Text13.SelectedText = "[]"
 			Text13.Focus()
 			'[］
-			Dim i = Text13.SelectionStart
-			Text13.SelectionStart = i - 1
+			Text13.SelectionStart -= 1
 		ElseIf Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Text1.SelectedText = "[]"
 			Text1.Focus()
 			'[］
-			Dim i = Text1.SelectionStart
-			Text1.SelectionStart = i - 1
+			Text1.SelectionStart -= 1
 		End If
 	End Sub
 	Private Sub 中カッコ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 中カッコ.Click
@@ -169,14 +157,12 @@ Partial Friend Class Form1
 			Text13.SelectedText = "｛｝"
 			Text13.Focus()
 			'[］
-			Dim i = Text13.SelectionStart
-			Text13.SelectionStart = i - 1
+			Text13.SelectionStart -= 1
 		ElseIf Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
 			Text1.SelectedText = "｛｝"
 			Text1.Focus()
 			'[］
-			Dim i = Text1.SelectionStart
-			Text1.SelectionStart = i - 1
+			Text1.SelectionStart -= 1
 		End If
 	End Sub
 

@@ -19,13 +19,10 @@ Partial Friend Class Form2
 	End Sub
 	
     Private Sub Form2_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-        If UnloadMode = System.Windows.Forms.CloseReason.UserClosing Then
-            Cancel = True
+        If eventArgs.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
+            eventArgs.Cancel = True
             Me.Hide()
         End If
-        eventArgs.Cancel = Cancel
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

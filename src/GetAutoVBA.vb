@@ -91,7 +91,7 @@ Module GetAutoVBA
     ''' Returns True on success and Nothing after showing a message on any failure.
     ''' </summary>
     Public Function GetAcad()
-        Dim p
+        Dim Ver
 
         Try
             com_Acad()
@@ -119,9 +119,9 @@ Module GetAutoVBA
             ACADApp.Visible = True
             ' Val reads only the leading number, e.g. "18.2s" gives 18.2; the minimum version
             ' applies to acad only.
-            p = Val(ACADApp.Version)
+            Ver = Val(ACADApp.Version)
             If ProcName = "acad" Then
-                If p < 18.2 Then
+                If Ver < 18.2 Then
                     MessageBox.Show("AutocadのVersionが対応していません｡", "警告", MessageBoxButtons.OK, MessageBoxIcon.Stop)
                     ACADApp = Nothing
                     Return Nothing

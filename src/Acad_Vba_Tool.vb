@@ -251,7 +251,6 @@ Module Acad_Vba_Tool
         If Linecolor <> 0 Then Arc.Color = Linecolor
 
         If linw1 <> 0 Then Arc.LineWeight = linw1
-        If Linecolor <> 0 Then Arc.Color = Linecolor
 
         If LType <> "" Then Arc.Linetype = LType
         Arc.LinetypeScale = Lscal

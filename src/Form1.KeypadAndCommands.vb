@@ -197,7 +197,4 @@ Partial Friend Class Form1
     Private Sub Command29_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command29.Click
         My.Forms.Form2.Show()
     End Sub
-#Region "Windows フォーム デザイナで生成されたコード "
-	
-#End Region 
 End Class

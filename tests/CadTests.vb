@@ -1,7 +1,7 @@
 Imports LT_CALC3_REG
 
 ''' <summary>
-''' The CAD jobs on the AutoCAD stand-in's drawing, with a process named acad running as GetAcad
+''' The CAD imports on the AutoCAD stand-in's drawing, with a process named acad running as GetAcad
 ''' looks for one.
 ''' </summary>
 Public Class CadTests
